@@ -152,8 +152,8 @@ Partial Public Class exportFile
                                 With rng
                                     .Style.Font.Bold = True
                                     .Style.Fill.PatternType = ExcelFillStyle.Solid
-                                    .Style.Fill.BackgroundColor.SetColor(Drawing.Color.DarkBlue)
-                                    .Style.Font.Color.SetColor(Drawing.Color.White)
+                                    .Style.Fill.BackgroundColor.SetColor(System.Drawing.Color.DarkBlue)
+                                    .Style.Font.Color.SetColor(System.Drawing.Color.White)
                                 End With
                             End Using
                             ' Refits after the header style is applied, with a minimum width of 0.

@@ -1,0 +1,3 @@
+Public Class ResetTerminals
+    Inherits System.Windows.Forms.Form
+End Class

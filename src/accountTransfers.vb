@@ -1,0 +1,3 @@
+Public Class accountTransfers
+    Inherits System.Windows.Forms.Form
+End Class
