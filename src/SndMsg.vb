@@ -68,7 +68,7 @@ Public Class SndMsg
         If MessageBox.Show("Do you want to send the text", cmy + "  Ticker Text", MessageBoxButtons.YesNo) = DialogResult.Yes Then
             ' Each CRLF becomes two spaces so the text stays on one line; a lone CR or LF is sent
             ' unchanged. The returned string goes straight to the status bar.
-            SL.Text = wsd.SendMessage(lid, grp, ven, txtMessage.Text.Replace(vbCrLf, "  ").Replace("'", "''"))
+            SL.Text = wsd.SendMessage(lid, org, grp, txtMessage.Text.Replace(vbCrLf, "  ").Replace("'", "''"))
         End If
     End Sub
     Private Sub txtMessage_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMessage.TextChanged

@@ -90,4 +90,17 @@ Partial Public Class exportFile
     End Function
 
 
+    ''' <summary>
+    ''' The daily export: runs, for the day d, each export whose file name is set.
+    ''' </summary>
+    Friend Sub dailyExport(ByVal d As String)
+        If txtTransactions.Text <> "" Then exportTransactions(d, d)
+        If txtVenueList.Text <> "" Then exportVenueList()
+        If txtCashReport.Text <> "" Then exportCashReport(d, d)
+        If txtDayReport.Text <> "" Then exportDayReport(d, d)
+        If txtPoolsReport.Text <> "" Then exportPoolsReport(d, d)
+        If txtBetsPaidReport.Text <> "" Then exportBetsPaidReport(d, d)
+        If txtBetsReport.Text <> "" Then exportBetsReport(d, d)
+    End Sub
+
 End Class

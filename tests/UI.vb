@@ -1,0 +1,60 @@
+''' <summary>
+''' Drives the program as a user would: the main window as the program starts it, and the answer
+''' to the next modal dialog (cal, a message box) given by clicking one of its buttons.
+''' </summary>
+Public Module UI
+
+    Public Function Main() As TermOrgsMain
+        Dim f = TermOrgs.My.MyProject.Forms.TermOrgsMain
+        If Not f.Visible Then f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Clicks the button with this text on the next dialog that opens.</summary>
+    Public Sub Answer(ByVal button As String)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   Dim b = FindButton(f, button)
+                                   If b IsNot Nothing AndAlso f.Visible Then
+                                       t.Stop()
+                                       b.PerformClick()
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    ''' <summary>Picks a date range in cal and answers its OK.</summary>
+    Public Sub PickRange(ByVal s As String, ByVal e As String)
+        TermOrgs.My.MyProject.Forms.cal.dtpStart.Value = Date.Parse(s)
+        TermOrgs.My.MyProject.Forms.cal.dtpEnd.Value = Date.Parse(e)
+        Answer("OK")
+    End Sub
+
+    Private Function FindButton(ByVal c As Control, ByVal text As String) As Button
+        For Each x As Control In c.Controls
+            If TypeOf x Is Button AndAlso x.Text.Replace("&", "") = text Then Return x
+            Dim b = FindButton(x, text)
+            If b IsNot Nothing Then Return b
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Clicks a list entry as the user would: selects it and raises Click.</summary>
+    Public Sub ClickItem(ByVal lst As Control, ByVal text As String)
+        If TypeOf lst Is ListBox Then
+            Dim l As ListBox = lst
+            For i As Integer = 0 To l.Items.Count - 1
+                If l.Items(i).ToString.EndsWith(text) Then l.SelectedIndex = i
+            Next
+        Else
+            For Each it As ListViewItem In CType(lst, ListView).Items
+                it.Selected = (it.Text = text)
+            Next
+        End If
+        lst.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lst, New Object() {EventArgs.Empty})
+    End Sub
+End Module
