@@ -88,7 +88,7 @@ Public Class PrintReport
             pdfPath = "PDF NOT CREATED"
         ElseIf pdfPath.EndsWith(".pdf") Then
             TermOrgsMain.showWaiting()
-            downloadPDF("http://pdf.reportserver.example/Cmy/" & cmy & "/" & pdfPath)
+            downloadPDF(My.Settings.reportServer & "Cmy/" & cmy & "/" & pdfPath)
             Threading.Thread.Sleep(2000)
             TermOrgsMain.showWaiting()
             showPDF(pdfPath)
