@@ -12,6 +12,8 @@ Public Module UI
     End Function
 
     ''' <summary>Clicks the button with this text on the next dialog that opens.</summary>
+    Public LastDialog As String
+
     Public Sub Answer(ByVal button As String)
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
@@ -19,6 +21,7 @@ Public Module UI
                                    Dim b = FindButton(f, button)
                                    If b IsNot Nothing AndAlso f.Visible Then
                                        t.Stop()
+                                       LastDialog = f.Text
                                        b.PerformClick()
                                        Exit For
                                    End If
@@ -43,14 +46,14 @@ Public Module UI
         Return Nothing
     End Function
 
-    ''' <summary>Clicks a list entry as the user would: selects it and raises Click.</summary>
+    ''' <summary>Clicks a control as the user would: selects the list entry ending in text and raises Click.</summary>
     Public Sub ClickItem(ByVal lst As Control, ByVal text As String)
         If TypeOf lst Is ListBox Then
             Dim l As ListBox = lst
             For i As Integer = 0 To l.Items.Count - 1
                 If l.Items(i).ToString.EndsWith(text) Then l.SelectedIndex = i
             Next
-        Else
+        ElseIf TypeOf lst Is ListView Then
             For Each it As ListViewItem In CType(lst, ListView).Items
                 it.Selected = (it.Text = text)
             Next
