@@ -20,4 +20,6 @@ if [ -d stubs/BackEnd ]; then
   trap 'kill $BE 2>/dev/null' EXIT
   sleep 2
 fi
-cd "$OUT" && MONO_IOMAP=all mono TermOrgs.exe
+# the host's PDF reader, "acrobat", is Debian's mupdf here
+mkdir -p "$OUT/viewer" && ln -sf "$(command -v mupdf)" "$OUT/viewer/acrobat"
+cd "$OUT" && PATH="$OUT/viewer:$PATH" MONO_IOMAP=all mono TermOrgs.exe
