@@ -45,7 +45,7 @@ Partial Public Class exportFile
             ' With zero records the method returns before any file is deleted or created, so an
             ' earlier export at the same path stays as it was.
             If .ntx = 0 Then
-                labVenueListStatus.Text = "NO TRANSACTIONS"
+                labTransactionStatus.Text = "NO TRANSACTIONS"
                 Cursor = Cursors.Default
                 Exit Sub
             End If

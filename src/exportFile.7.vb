@@ -169,14 +169,27 @@ Partial Public Class exportFile
                     'write out xml
                     writer.WriteStartDocument()
                     writer.WriteStartElement("BetsReport")
-                    For cntr = 0 To pb.cnt - 1
+                    For cntr = 0 To bs.cnt - 1
                         writer.WriteStartElement("Bets")
-                        writer.WriteElementString("ser", pb.betsPaid(cntr).ser)
-                        writer.WriteElementString("cdt", pb.betsPaid(cntr).cdt)
-                        writer.WriteElementString("ctm", pb.betsPaid(cntr).ctm)
-                        ' The "N" format follows the current culture. For example, 1234.5 becomes
-                        ' "1,234.50" with en-US settings.
-                        writer.WriteElementString("pay", pb.betsPaid(cntr).pay.ToString("N"))
+                        writer.WriteElementString("tid", bs.bets(cntr).tid)
+                        writer.WriteElementString("dat", bs.bets(cntr).dat)
+                        writer.WriteElementString("chl", bs.bets(cntr).chl)
+                        writer.WriteElementString("flx", bs.bets(cntr).flx)
+                        writer.WriteElementString("qip", bs.bets(cntr).qip)
+                        writer.WriteElementString("fcs", bs.bets(cntr).fcs)
+                        writer.WriteElementString("tcs", bs.bets(cntr).tcs)
+                        writer.WriteElementString("unt", bs.bets(cntr).unt)
+                        writer.WriteElementString("usr", bs.bets(cntr).usr)
+                        writer.WriteElementString("stk", bs.bets(cntr).stk)
+                        writer.WriteElementString("sys", bs.bets(cntr).sys)
+                        writer.WriteElementString("typ", bs.bets(cntr).typ)
+                        writer.WriteElementString("bop", bs.bets(cntr).bop)
+                        writer.WriteElementString("bts", bs.bets(cntr).bts)
+                        writer.WriteElementString("wnd", bs.bets(cntr).wnd)
+                        writer.WriteElementString("rac", bs.bets(cntr).rac)
+                        writer.WriteElementString("amt", bs.bets(cntr).amt)
+                        writer.WriteElementString("rfd", bs.bets(cntr).rfd)
+                        writer.WriteElementString("shp", bs.bets(cntr).shp)
                         writer.WriteEndElement()
                     Next
                     writer.WriteEndElement()
@@ -194,11 +207,26 @@ Partial Public Class exportFile
                 Try
                     fs.WriteLine("BetsReport")
                     fs.WriteLine("Bets")
-                    For cntr = 0 To pb.cnt - 1
-                        strData = pb.betsPaid(cntr).ser + ","
-                        strData = strData + pb.betsPaid(cntr).cdt + ","
-                        strData = strData + pb.betsPaid(cntr).ctm + ","
-                        strData = strData + pb.betsPaid(cntr).pay.ToString("N")
+                    For cntr = 0 To bs.cnt - 1
+                        strData = bs.bets(cntr).tid & ","
+                        strData = strData & bs.bets(cntr).dat & ","
+                        strData = strData & bs.bets(cntr).chl & ","
+                        strData = strData & bs.bets(cntr).flx & ","
+                        strData = strData & bs.bets(cntr).qip & ","
+                        strData = strData & bs.bets(cntr).fcs & ","
+                        strData = strData & bs.bets(cntr).tcs & ","
+                        strData = strData & bs.bets(cntr).unt & ","
+                        strData = strData & bs.bets(cntr).usr & ","
+                        strData = strData & bs.bets(cntr).stk & ","
+                        strData = strData & bs.bets(cntr).sys & ","
+                        strData = strData & bs.bets(cntr).typ & ","
+                        strData = strData & bs.bets(cntr).bop & ","
+                        strData = strData & bs.bets(cntr).bts & ","
+                        strData = strData & bs.bets(cntr).wnd & ","
+                        strData = strData & bs.bets(cntr).rac & ","
+                        strData = strData & bs.bets(cntr).amt & ","
+                        strData = strData & bs.bets(cntr).rfd & ","
+                        strData = strData & bs.bets(cntr).shp
                         fs.WriteLine(strData)
                     Next
                     Me.labBetsReportStatus.Text = "COMPLETE"
