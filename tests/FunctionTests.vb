@@ -48,10 +48,10 @@ Public Class FunctionTests
         f.dtp.Value = Now
         Dim tick = Sub() f.exportTimer.GetType().GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.exportTimer, {EventArgs.Empty})
         tick()
-        Assert.True(File.Exists(Path.Combine(dir, "venues.txt")))
-        File.Delete(Path.Combine(dir, "venues.txt"))
+        Assert.Contains("MARINA", File.ReadAllText(Directory.GetFiles(dir).Single()))
+        File.Delete(Directory.GetFiles(dir).Single())
         tick()
-        Assert.False(File.Exists(Path.Combine(dir, "venues.txt")))
+        Assert.Empty(Directory.GetFiles(dir))
         f.chkDailyExport.Checked = True
         UI.ClickItem(f.chkDailyExport, "")
         Assert.False(f.exportTimer.Enabled)

@@ -11,12 +11,18 @@ Public Module UI
         Return f
     End Function
 
-    ''' <summary>Clicks the button with this text on the next dialog that opens.</summary>
+    '''<summary>The title of the last dialog answered.</summary>
     Public LastDialog As String
+    Private pending As Timer
 
+    ''' <summary>Clicks the button with this text on the next dialog that opens within 5 seconds.</summary>
     Public Sub Answer(ByVal button As String)
-        Dim t As New Timer With {.Interval = 100}
+        pending?.Stop()
+        Dim t As New Timer With {.Interval = 100}, ticks As Integer = 0
+        pending = t
         AddHandler t.Tick, Sub()
+                               ticks += 1
+                               If ticks > 50 Then t.Stop()
                                For Each f As Form In Application.OpenForms
                                    Dim b = FindButton(f, button)
                                    If b IsNot Nothing AndAlso f.Visible Then
