@@ -18,7 +18,7 @@ Public Class NewsTicker
     End Sub
 
     Private Sub tmr_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmr.Tick
-        Dim w As Single = Me.CreateGraphics.MeasureString(Me.Text, Me.Font).Width
+        Dim w As Single = TextRenderer.MeasureText(Me.Text, Me.Font).Width
         pos -= 2
         If pos < -w Then pos = Me.Width
         Me.Invalidate()

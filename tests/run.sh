@@ -21,4 +21,4 @@ cd "$OUT"
 # settings the tests save start afresh each run
 rm -rf "$OUT/data"
 XDG_DATA_HOME="$OUT/data" PATH="$OUT/fakebin:$PATH" MONO_IOMAP=all xvfb-run -a -s "-screen 0 1400x1000x24" \
-  mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" Tests.dll -parallel none $XUNIT_ARGS
+  mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" Tests.dll -parallel none
