@@ -29,6 +29,7 @@ Public Class FunctionTests
     <Fact>
     Public Sub ExportReportOpensTheExportWindow()
         Dim f = UI.Main()
+        TermOrgs.My.MySettings.Default.exportPath = "c:\"
         UI.Answer("No")
         f.btnExportReport.PerformClick()
         Dim x = Opened(Of exportFile)()
@@ -40,6 +41,7 @@ Public Class FunctionTests
     <Fact>
     Public Sub DailyExportRunsOnceAtItsMinute()
         Dim f = UI.Main()
+        f.btnOrg.PerformClick()
         Dim dir = Path.Combine(Path.GetTempPath(), "daily" & Now.Ticks)
         TermOrgs.My.MySettings.Default.exportPath = dir
         f.chkDailyExport.Checked = False
