@@ -1,3 +1,4 @@
+' Part of the back-end stand-in (see Program.vb): the BELSAVIK report service's makers.
 Imports System.IO
 Imports iTextSharp.text.pdf
 Imports TermOrgs.wsSOLVARA

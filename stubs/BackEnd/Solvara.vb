@@ -1,3 +1,4 @@
+' Part of the back-end stand-in (see Program.vb): the wsSOLVARA service's methods.
 Imports TermOrgs.wsSOLVARA
 
 ''' <summary>
