@@ -121,7 +121,7 @@ Partial Class accountTransfers
         '
         Me.labError.Location = New System.Drawing.Point(10, 210)
         Me.labError.Name = "labError"
-        Me.labError.Size = New System.Drawing.Size(300, 20)
+        Me.labError.Size = New System.Drawing.Size(300, 40)
         Me.labError.TabIndex = 9
         Me.labError.Text = ""
         '

@@ -36,7 +36,7 @@ Public Class accountTransfers
         Try
             Dim d As Double = Double.Parse(txtAmount.Text)
             Dim b As balance = wsd.DebitCredit(cboSource.SelectedItem.lid, cboDestination.SelectedItem.lid, d, "TRANSFER")
-            labError.Text = "BALANCE " & b.bal
+            labError.Text = b.exm & "  BALANCE " & b.bal
         Catch ex As Exception
             qes.message(3, "TRANSFER FUNDS", "AMOUNT NOT TRANSFERRED  " & ex.Message)
         End Try

@@ -21,6 +21,7 @@ Public Class FunctionTests
         UI.Answer("Yes")
         m.btnSend.PerformClick()
         Assert.Equal("MESSAGE SENT TO 2 TERMINALS", m.SL.Text)
+        Assert.Contains(m.SL, m.StatusStrip1.Items.Cast(Of ToolStripItem)())
         m.btnClearText.PerformClick()
         Assert.Equal("", m.txtMessage.Text)
         m.Close()

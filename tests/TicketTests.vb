@@ -38,13 +38,16 @@ Public Class TicketTests
         t.cboDestination.SelectedIndex = 1
         t.txtAmount.Text = "100"
         t.btnTransfer.PerformClick()
-        Assert.Equal("BALANCE 1100.00", t.labError.Text)
+        Assert.Equal("TRANSFER 100.00 FROM OSU TO TEMA  BALANCE 1100.00", t.labError.Text)
         Assert.Equal(500.0, wsd.GetCommunity(cmy).org(1).grp(0).ven(1).bal)
         t.txtAmount.Text = "ten"
         UI.Answer("OK")
         t.btnTransfer.PerformClick()
         Assert.Equal("TRANSFER FUNDS", UI.LastDialog)
-        Assert.Equal("BALANCE 1100.00", t.labError.Text)
+        Assert.Equal("TRANSFER 100.00 FROM OSU TO TEMA  BALANCE 1100.00", t.labError.Text)
+        t.txtAmount.Text = "5000"
+        t.btnTransfer.PerformClick()
+        Assert.Equal("INSUFFICIENT FUNDS AT OSU  BALANCE 1100.00", t.labError.Text)
         t.Close()
     End Sub
 End Class
