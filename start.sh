@@ -3,6 +3,8 @@
 # "start.sh --fonts DIR" only lays the fonts PrintReport loads (c:\\windows\\fonts\\arial*.ttf) in DIR.
 set -e
 cd "$(dirname "$0")"
+# the designers' "Microsoft Sans Serif" is drawn with Nimbus Sans (fonts.conf)
+export FONTCONFIG_FILE=$PWD/fonts.conf
 fonts() {
   mkdir -p "$1/c:/windows/fonts"
   for f in arial:Regular arialBD:Bold arialBI:BoldItalic; do

@@ -4,6 +4,7 @@
 set -e
 cd "$(dirname "$0")/.."
 ROOT=$PWD
+export FONTCONFIG_FILE=$ROOT/fonts.conf
 dotnet build -nologo -v q tests/Tests.vbproj
 [ -d stubs/BackEnd ] && dotnet build -nologo -v q stubs/BackEnd/BackEnd.vbproj
 OUT=$ROOT/tests/bin/Debug/net48
