@@ -18,20 +18,20 @@ Public Class PrintReport
     Dim bf2 As iTextSharp.text.pdf.BaseFont = iTextSharp.text.pdf.BaseFont.CreateFont("c:\\windows\\fonts\\arialBD.ttf", "Cp1252", True)
     Dim bf3 As iTextSharp.text.pdf.BaseFont = iTextSharp.text.pdf.BaseFont.CreateFont("c:\\windows\\fonts\\arialBI.ttf", "Cp1252", True)
 
-    Dim f05 As New Drawing.Font("Ariel", 5, FontStyle.Regular, GraphicsUnit.Point)
-    Dim f06 As New Drawing.Font("Ariel", 6, FontStyle.Regular, GraphicsUnit.Point)
-    Dim f07 As New Drawing.Font("Ariel", 7, FontStyle.Regular, GraphicsUnit.Point)
-    Dim f07b As New Drawing.Font("Ariel", 7, FontStyle.Bold, GraphicsUnit.Point)
-    Dim f08 As New Drawing.Font("Ariel", 8, FontStyle.Regular, GraphicsUnit.Point)
-    Dim f08b As New Drawing.Font("Ariel", 8, FontStyle.Bold, GraphicsUnit.Point)
-    Dim f09 As New Drawing.Font("Ariel", 9, FontStyle.Bold, GraphicsUnit.Point)
-    Dim f10 As New Drawing.Font("Ariel", 10, FontStyle.Regular, GraphicsUnit.Point)
-    Dim f10b As New Drawing.Font("Ariel", 10, FontStyle.Bold, GraphicsUnit.Point)
-    Dim f12 As New Drawing.Font("Ariel", 12, FontStyle.Regular, GraphicsUnit.Point)
-    Dim f12b As New Drawing.Font("Ariel", 12, FontStyle.Bold, GraphicsUnit.Point)
-    Dim f14b As New Drawing.Font("Ariel", 14, FontStyle.Bold, GraphicsUnit.Point)
-    Dim f16 As New Drawing.Font("Ariel", 16, FontStyle.Bold, GraphicsUnit.Point)
-    Dim f18 As New Drawing.Font("Ariel", 18, FontStyle.Bold, GraphicsUnit.Point)
+    Dim f05 As New Drawing.Font("Arial", 5, FontStyle.Regular, GraphicsUnit.Point)
+    Dim f06 As New Drawing.Font("Arial", 6, FontStyle.Regular, GraphicsUnit.Point)
+    Dim f07 As New Drawing.Font("Arial", 7, FontStyle.Regular, GraphicsUnit.Point)
+    Dim f07b As New Drawing.Font("Arial", 7, FontStyle.Bold, GraphicsUnit.Point)
+    Dim f08 As New Drawing.Font("Arial", 8, FontStyle.Regular, GraphicsUnit.Point)
+    Dim f08b As New Drawing.Font("Arial", 8, FontStyle.Bold, GraphicsUnit.Point)
+    Dim f09 As New Drawing.Font("Arial", 9, FontStyle.Bold, GraphicsUnit.Point)
+    Dim f10 As New Drawing.Font("Arial", 10, FontStyle.Regular, GraphicsUnit.Point)
+    Dim f10b As New Drawing.Font("Arial", 10, FontStyle.Bold, GraphicsUnit.Point)
+    Dim f12 As New Drawing.Font("Arial", 12, FontStyle.Regular, GraphicsUnit.Point)
+    Dim f12b As New Drawing.Font("Arial", 12, FontStyle.Bold, GraphicsUnit.Point)
+    Dim f14b As New Drawing.Font("Arial", 14, FontStyle.Bold, GraphicsUnit.Point)
+    Dim f16 As New Drawing.Font("Arial", 16, FontStyle.Bold, GraphicsUnit.Point)
+    Dim f18 As New Drawing.Font("Arial", 18, FontStyle.Bold, GraphicsUnit.Point)
 
     Dim doc As System.Drawing.Printing.PrintDocument
     Dim pvd As PrintPreviewDialog
@@ -355,7 +355,7 @@ Public Class PrintReport
         Dim p As New ProcessStartInfo()
         p.Verb = "print"
         p.FileName = Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("Microsoft").OpenSubKey("Windows").OpenSubKey("CurrentVersion").OpenSubKey("App Paths").OpenSubKey("AcroRd32.exe").GetValue(String.Empty).ToString()
-        p.Arguments = DocumentName
+        p.Arguments = "/p /h " & DocumentName
         p.CreateNoWindow = True
         p.WindowStyle = ProcessWindowStyle.Hidden
         p.UseShellExecute = False
@@ -429,7 +429,7 @@ Public Class PrintReport
             End With
 
         Catch ex As Exception
-            y = ex.Message
+            Throw
         End Try
     End Sub
     Public Function sweepReceipt(ByVal a() As String) As String
@@ -484,7 +484,7 @@ Public Class PrintReport
             End With
 
         Catch ex As Exception
-            y = ex.Message
+            Throw
         End Try
     End Sub
     Public Function PrintReceipt(ByVal a As String) As String
@@ -515,6 +515,7 @@ Public Class PrintReport
         Dim f As Drawing.Font = f08
         Dim dashedPen As New Pen(Color.LightGray, 0.5F)
         Dim DashValues As Single() = {1, 1}
+        dashedPen.DashPattern = DashValues
 
         Try
             e.Graphics.PageUnit = GraphicsUnit.Point
@@ -542,7 +543,7 @@ Public Class PrintReport
             End With
 
         Catch ex As Exception
-            y = ex.Message
+            Throw
         End Try
     End Sub
     Public Function PrintTicket(ByVal r As TermOrgs.wsSOLVARA.Ticket) As String
@@ -579,6 +580,7 @@ Public Class PrintReport
         Dim aTxt As String = String.Empty
         Dim dashedPen As New Pen(Color.LightGray, 0.5F)
         Dim DashValues As Single() = {1, 1}
+        dashedPen.DashPattern = DashValues
 
         Try
             e.Graphics.PageUnit = GraphicsUnit.Point
@@ -644,6 +646,7 @@ Public Class PrintReport
                 .DrawLine(dashedPen, New Point(10, zLine), New Point(200, zLine))
             End With
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Private Function GenerateBarCode(ByVal s As String) As System.Drawing.Image
