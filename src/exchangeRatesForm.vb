@@ -45,7 +45,7 @@ Public Class exchangeRatesForm
         txtLocalExt.Text = cy.org(odx).ext
         txtLocalRate.Text = cy.org(odx).exz
         ' Rates are shown with four decimals here, but in the culture's "N" format after a
-        ' save.
+        ' save, or with up to five decimals for the pots rates.
         txtBaseRate.Text = cy.org(odx).exr.ToString("0.0000")
         txtOrganizationRate.Text = cy.org(odx).exy.ToString("0.0000")
         txtUKPotsRate.Text = cy.org(odx).exo.ToString("0.0000")
@@ -88,6 +88,8 @@ Public Class exchangeRatesForm
             result = wsd.SetExcSymbol(org, txtLocalExc.Text)
             If result = "success" Then
                 cy.org(odx).exc = txtLocalExc.Text
+                excChanged = False
+                ledExc.BackColor = Color.Brown
             Else
                 labError.Text = "EXC EXCHANGE SYMBOL NOT CHANGED"
             End If
@@ -104,6 +106,8 @@ Public Class exchangeRatesForm
             result = wsd.SetExtSymbol(org, txtLocalExt.Text)
             If result = "success" Then
                 cy.org(odx).ext = txtLocalExt.Text
+                extChanged = False
+                ledExt.BackColor = Color.Brown
             Else
                 labError.Text = "EXT EXCHANGE SYMBOL NOT CHANGED"
             End If
@@ -126,6 +130,8 @@ Public Class exchangeRatesForm
             If result = "success" Then
                 cy.org(odx).exz = d
                 txtLocalRate.Text = d.ToString("N")
+                locChanged = False
+                ledLoc.BackColor = Color.Brown
             Else
                 labError.Text = "LOCAL EXCHANGE RATE NOT CHANGED"
             End If
@@ -143,6 +149,8 @@ Public Class exchangeRatesForm
             If result = "success" Then
                 cy.org(odx).exr = d
                 txtBaseRate.Text = d.ToString("N")
+                basChanged = False
+                ledBas.BackColor = Color.Brown
             Else
                 labError.Text = "BASE EXCHANGE RATE NOT CHANGED"
             End If
@@ -160,6 +168,8 @@ Public Class exchangeRatesForm
             If result = "success" Then
                 cy.org(odx).exy = d
                 txtOrganizationRate.Text = d.ToString("N")
+                orgChanged = False
+                ledOrg.BackColor = Color.Brown
             Else
                 labError.Text = "ORG EXCHANGE RATE NOT CHANGED"
             End If
@@ -179,9 +189,11 @@ Public Class exchangeRatesForm
             result = wsd.SetUKPotsRate(org, d)
             If result = "complete" Then
                 cy.org(odx).exo = d
-                ' "N" uses the current culture's default number of decimals. With two
-                ' decimals, 1.23457 shows as "1.23" while the cache holds 1.23457.
-                txtUKPotsRate.Text = d.ToString("N")
+                ' Shown with up to five decimals, so 1.23457 shows as "1.23457", matching
+                ' the value held in the cache.
+                txtUKPotsRate.Text = d.ToString("0.#####")
+                ukpChanged = False
+                ledUkp.BackColor = Color.Brown
             Else
                 labError.Text = "UK POTS EXCHANGE RATE NOT CHANGED EX:- " & result
             End If
@@ -199,7 +211,9 @@ Public Class exchangeRatesForm
             result = wsd.SetIEPotsRate(org, d)
             If result = "complete" Then
                 cy.org(odx).exv = d
-                txtIEPotsRate.Text = d.ToString("N")
+                txtIEPotsRate.Text = d.ToString("0.#####")
+                iepChanged = False
+                ledIep.BackColor = Color.Brown
             Else
                 labError.Text = "IE POTS EXCHANGE RATE NOT CHANGED EX:- " & result
             End If
@@ -217,7 +231,9 @@ Public Class exchangeRatesForm
             result = wsd.SetSEPotsRate(org, d)
             If result = "complete" Then
                 cy.org(odx).exu = d
-                txtSEPotsRate.Text = d.ToString("N")
+                txtSEPotsRate.Text = d.ToString("0.#####")
+                sepChanged = False
+                ledSep.BackColor = Color.Brown
             Else
                 labError.Text = "SE POTS EXCHANGE RATE NOT CHANGED EX:- " & result
             End If
