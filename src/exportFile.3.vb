@@ -13,6 +13,7 @@ Partial Public Class exportFile
     Private Sub exportCashReport(sd As String, ed As String)
 
         Me.Cursor = Cursors.WaitCursor
+        Try
 
         Dim fileName As String = String.Empty
         Dim outstring As String = String.Empty
@@ -261,9 +262,13 @@ Partial Public Class exportFile
             End Using
         End If
 
-        ' This is only reached when no exception escapes the export. Anything other than an
-        ' IOException leaves the wait cursor showing.
+        Catch exportExc As IOException
+            qes.message(3, "FILE I/O ERROR", exportExc.Message)
+            labCashReportStatus.Text = "ERROR"
+        Finally
+        ' Reached after every branch and any exception, so the wait cursor is cleared.
         Me.Cursor = Cursors.Default
+        End Try
 
     End Sub
 
@@ -274,6 +279,7 @@ Partial Public Class exportFile
     Private Sub exportVenueList()
 
         Me.Cursor = Cursors.WaitCursor
+        Try
 
         Dim fileName As String = String.Empty
         Dim outstring As String = String.Empty
@@ -436,7 +442,12 @@ Partial Public Class exportFile
             End Using
         End If
 
+        Catch exportExc As IOException
+            qes.message(3, "FILE I/O ERROR", exportExc.Message)
+            labVenueListStatus.Text = "ERROR"
+        Finally
         Me.Cursor = Cursors.Default
+        End Try
 
     End Sub
 
