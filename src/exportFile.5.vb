@@ -13,6 +13,7 @@ Partial Public Class exportFile
     ''' </summary>
     Private Sub exportDayReport(ByVal sd As String, ByVal ed As String)
         Me.Cursor = Cursors.WaitCursor
+        Try
         Dim i, j, k As Integer
         Dim s, ln As String
         Dim xws As New XmlWriterSettings()
@@ -275,7 +276,7 @@ Partial Public Class exportFile
                 ' Layout: a label line for each section. Credit, debit and count values follow one
                 ' per line in A, R, S, T order. List rows are comma-joined in the same column
                 ' order as the spreadsheet.
-                Using w As New IO.StreamWriter(File.Open(s, FileMode.OpenOrCreate))
+                Using w As New IO.StreamWriter(File.Open(s, FileMode.Create))
                     Try
                         w.WriteLine("Credit")
                         w.WriteLine(pp.amtA.ToString("N"))
@@ -295,30 +296,30 @@ Partial Public Class exportFile
                         w.WriteLine("Sports")
                         For i = 0 To pp.cspt - 1
                             ln = pp.spt(i).spt & ","
-                            ln &= pp.spt(i).amt.ToString("N") & ","
-                            ln &= pp.spt(i).pay.ToString("N") & ","
-                            ln &= pp.spt(i).cnt.ToString("N") & ","
-                            ln &= pp.spt(i).avg.ToString("N")
+                            ln &= pp.spt(i).amt.ToString("F2", CultureInfo.InvariantCulture) & ","
+                            ln &= pp.spt(i).pay.ToString("F2", CultureInfo.InvariantCulture) & ","
+                            ln &= pp.spt(i).cnt.ToString("F2", CultureInfo.InvariantCulture) & ","
+                            ln &= pp.spt(i).avg.ToString("F2", CultureInfo.InvariantCulture)
                             w.WriteLine(ln)
                         Next i
                         w.WriteLine("Pools")
                         For i = 0 To pp.ctps - 1
                             ln = pp.tps(i).tpl & ","
                             ln &= pp.tps(i).tps & ","
-                            ln &= pp.tps(i).amt.ToString("N") & ","
-                            ln &= pp.tps(i).pay.ToString("N") & ","
-                            ln &= pp.tps(i).cnt.ToString("N") & ","
-                            ln &= pp.tps(i).avg.ToString("N")
+                            ln &= pp.tps(i).amt.ToString("F2", CultureInfo.InvariantCulture) & ","
+                            ln &= pp.tps(i).pay.ToString("F2", CultureInfo.InvariantCulture) & ","
+                            ln &= pp.tps(i).cnt.ToString("F2", CultureInfo.InvariantCulture) & ","
+                            ln &= pp.tps(i).avg.ToString("F2", CultureInfo.InvariantCulture)
                             w.WriteLine(ln)
                         Next i
                         w.WriteLine("Tracks")
                         For i = 0 To pp.ctid - 1
                             ln = pp.tid(i).trk & ","
                             ln &= pp.tid(i).tid & ","
-                            ln &= pp.tid(i).amt.ToString("N") & ","
-                            ln &= pp.tid(i).pay.ToString("N") & ","
-                            ln &= pp.tid(i).cnt.ToString("N") & ","
-                            ln &= pp.tid(i).avg.ToString("N")
+                            ln &= pp.tid(i).amt.ToString("F2", CultureInfo.InvariantCulture) & ","
+                            ln &= pp.tid(i).pay.ToString("F2", CultureInfo.InvariantCulture) & ","
+                            ln &= pp.tid(i).cnt.ToString("F2", CultureInfo.InvariantCulture) & ","
+                            ln &= pp.tid(i).avg.ToString("F2", CultureInfo.InvariantCulture)
                             w.WriteLine(ln)
                         Next i
 
@@ -331,9 +332,14 @@ Partial Public Class exportFile
             End If
         End If
 
-        ' Reached after every branch that does not throw, including ERROR and NO TRANSACTIONS, so
+        Catch exportExc As IOException
+            qes.message(3, "FILE I/O ERROR", exportExc.Message)
+            labDayReportStatus.Text = "ERROR"
+        Finally
+        ' Reached after every branch, including ERROR, NO TRANSACTIONS and a thrown exception, so
         ' the wait cursor is cleared.
         Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
 End Class
