@@ -14,6 +14,7 @@ Partial Public Class exportFile
     ''' </summary>
     Private Sub exportPoolsReport(ByVal sd As String, ByVal ed As String)
         Me.Cursor = Cursors.WaitCursor
+        Try
 
         Dim fpth As String
         Dim ser As Integer
@@ -201,7 +202,12 @@ Partial Public Class exportFile
             End Using
         End If
 
+        Catch exportExc As IOException
+            qes.message(3, "FILE I/O ERROR", exportExc.Message)
+            labPoolsReportStatus.Text = "ERROR"
+        Finally
         Me.Cursor = Cursors.Default
+        End Try
 
     End Sub
 
@@ -212,6 +218,7 @@ Partial Public Class exportFile
     ''' </summary>
     Private Sub exportBetsPaidReport(ByVal sd As String, ByVal ed As String)
         Me.Cursor = Cursors.WaitCursor
+        Try
 
         Dim fpth As String
         Dim ser As Integer
@@ -355,7 +362,7 @@ Partial Public Class exportFile
                         line = pb.betsPaid(ser).ser + ","
                         line += pb.betsPaid(ser).cdt + ","
                         line += pb.betsPaid(ser).ctm + ","
-                        line += pb.betsPaid(ser).pay.ToString("N")
+                        line += pb.betsPaid(ser).pay.ToString("F2", CultureInfo.InvariantCulture)
                         sw.WriteLine(line)
                     Next
                     labBetsPaidReportStatus.Text = "COMPLETE"
@@ -368,7 +375,12 @@ Partial Public Class exportFile
             End Using
         End If
 
+        Catch exportExc As IOException
+            qes.message(3, "FILE I/O ERROR", exportExc.Message)
+            labBetsPaidReportStatus.Text = "ERROR"
+        Finally
         Me.Cursor = Cursors.Default
+        End Try
 
     End Sub
 
