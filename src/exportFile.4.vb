@@ -22,6 +22,7 @@ Partial Public Class exportFile
         Dim dr As ExcelRange
 
         Cursor = Cursors.WaitCursor
+        Try
 
         row = 0
 
@@ -35,8 +36,6 @@ Partial Public Class exportFile
         fileName = qualifyFolder(txtTransactions)
 
         With tx
-            ' Each early exit must restore the cursor itself, because the reset at the end of the
-            ' method is skipped.
             If fileName = String.Empty Then
                 labTransactionStatus.Text = "ERROR"
                 Cursor = Cursors.Default
@@ -342,7 +341,12 @@ Partial Public Class exportFile
 
         End If
 
+        Catch exportExc As IOException
+            qes.message(3, "FILE I/O ERROR", exportExc.Message)
+            labTransactionStatus.Text = "ERROR"
+        Finally
         Cursor = Cursors.Default
+        End Try
 
     End Sub
 

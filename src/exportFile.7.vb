@@ -15,6 +15,7 @@ Partial Public Class exportFile
     ''' </summary>
     Private Sub exportBetsReport(ByVal sd As String, ByVal ed As String)
         Me.Cursor = Cursors.WaitCursor
+        Try
         'declarations
         Dim cntr As Integer = 0
         Dim rowCntr As Integer = 0
@@ -25,8 +26,7 @@ Partial Public Class exportFile
         settings.Indent = True
         bs = wsd.GetBetsReport(lid, org, grp, sd, ed, False)
         strPath = qualifyFolder(Me.txtBetsReport)
-        ' An empty path from qualifyFolder is treated as an error. Each early exit resets the
-        ' cursor itself, or the wait cursor would stay on.
+        ' An empty path from qualifyFolder is treated as an error.
         If strPath = String.Empty Then
             Me.labBetsReportStatus.Text = "ERROR"
             Me.Cursor = Cursors.Default
@@ -236,7 +236,12 @@ Partial Public Class exportFile
                 End Try
             End Using
         End If
+        Catch exportExc As IOException
+            qes.message(3, "FILE I/O ERROR", exportExc.Message)
+            Me.labBetsReportStatus.Text = "ERROR"
+        Finally
         Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub btnTransactions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTransactions.Click
