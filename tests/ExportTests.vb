@@ -83,6 +83,17 @@ Public Class ExportTests
     End Sub
 
     <Fact>
+    Public Sub FolderThatCannotBeMadeShowsErrorAndClearsTheWaitCursor()
+        Directory.CreateDirectory(dir)
+        File.WriteAllText(Path.Combine(dir, "file"), "")
+        f.txtPath.Text = Path.Combine(dir, "file", "sub")
+        UI.PickRange("2026-12-01", "2026-12-02", "Yes")
+        Export(f.btnPoolsReport, "txt")
+        Assert.Equal("ERROR", f.labPoolsReportStatus.Text)
+        Assert.Equal(Cursors.Default, f.Cursor)
+    End Sub
+
+    <Fact>
     Public Sub NameEndingInItsExtensionInAnyCaseGetsNoSecondOne()
         f.txtVenueList.Text = "Venues.XML"
         Export(f.btnVenueList, "xml")

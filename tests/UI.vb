@@ -15,18 +15,19 @@ Public Module UI
     Public LastDialog As String
     Private pending As Timer
 
-    ''' <summary>Clicks the button with this text on the next dialog that opens within 5 seconds.</summary>
-    Public Sub Answer(ByVal button As String)
+    ''' <summary>Clicks the buttons with these texts, in turn, on the next dialogs that open within 5 seconds.</summary>
+    Public Sub Answer(ByVal ParamArray buttons() As String)
         pending?.Stop()
-        Dim t As New Timer With {.Interval = 100}, ticks As Integer = 0
+        Dim t As New Timer With {.Interval = 100}, ticks As Integer = 0, n As Integer = 0
         pending = t
         AddHandler t.Tick, Sub()
                                ticks += 1
                                If ticks > 50 Then t.Stop()
                                For Each f As Form In Application.OpenForms
-                                   Dim b = FindButton(f, button)
+                                   Dim b = FindButton(f, buttons(n))
                                    If b IsNot Nothing AndAlso f.Visible Then
-                                       t.Stop()
+                                       n += 1
+                                       If n = buttons.Length Then t.Stop()
                                        LastDialog = f.Text
                                        b.PerformClick()
                                        Exit For
@@ -36,11 +37,11 @@ Public Module UI
         t.Start()
     End Sub
 
-    ''' <summary>Picks a date range in cal and answers its OK.</summary>
-    Public Sub PickRange(ByVal s As String, ByVal e As String)
+    ''' <summary>Picks a date range in cal and answers its OK, then the dialogs that follow with more.</summary>
+    Public Sub PickRange(ByVal s As String, ByVal e As String, ByVal ParamArray more() As String)
         TermOrgs.My.MyProject.Forms.cal.dtpStart.Value = Date.Parse(s)
         TermOrgs.My.MyProject.Forms.cal.dtpEnd.Value = Date.Parse(e)
-        Answer("OK")
+        Answer({"OK"}.Concat(more).ToArray())
     End Sub
 
     Private Function FindButton(ByVal c As Control, ByVal text As String) As Button
