@@ -402,7 +402,6 @@ Public Class PrintReport
     Private Sub Doc_dropReceipt(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
 
         Dim x As Single = 0.0F
-        Dim y As String = ""
         Dim f As Drawing.Font = f08
 
         Try
@@ -456,7 +455,6 @@ Public Class PrintReport
     Private Sub Doc_sweepReceipt(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
 
         Dim x As Single = 0.0F
-        Dim y As String = ""
         Dim f As Drawing.Font = f08
 
         Try
@@ -511,7 +509,6 @@ Public Class PrintReport
     Private Sub Doc_PrintReceipt(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
 
         Dim x As Single = 0.0F
-        Dim y As String = ""
         Dim f As Drawing.Font = f08
         Dim dashedPen As New Pen(Color.LightGray, 0.5F)
         Dim DashValues As Single() = {1, 1}
@@ -552,7 +549,6 @@ Public Class PrintReport
         doc = New System.Drawing.Printing.PrintDocument
         doc.PrintController = New Printing.StandardPrintController()
         AddHandler doc.PrintPage, AddressOf Me.Doc_PrintTicket
-        ar = New wsSOLVARA.Ticket
         ar = r
         If ar.flg = 1 Then
             doc.PrinterSettings.PrinterName = ticketPrinter
