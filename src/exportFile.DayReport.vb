@@ -82,8 +82,8 @@ Partial Public Class exportFile
                             Worksheet.Cells(7, 3).Value = "cntR"
                             Worksheet.Cells(7, 4).Value = "cntS"
                             Worksheet.Cells(7, 5).Value = "cntT"
-                            ' Counts use "D" here, e.g. 1234 stays "1234". The XML and text
-                            ' branches format counts with "N", giving "1,234.00".
+                            ' Counts use "D" here, e.g. 1234 stays "1234". The XML branch and the
+                            ' text totals format counts with "N", giving "1,234.00".
                             Worksheet.Cells(8, 2).Value = pp.cntA.ToString("D")
                             Worksheet.Cells(8, 3).Value = pp.cntR.ToString("D")
                             Worksheet.Cells(8, 4).Value = pp.cntS.ToString("D")
