@@ -231,7 +231,7 @@ Partial Public Class exportFile
                             .WriteElementString("lid", tx.trx(i).lid)
                             .WriteElementString("org", tx.trx(i).org)
                             .WriteElementString("pay", tx.trx(i).pay)
-                            .WriteElementString("ray", tx.trx(i).rac)
+                            .WriteElementString("rac", tx.trx(i).rac)
                             .WriteElementString("rfd", tx.trx(i).rfd)
                             .WriteElementString("ser", tx.trx(i).ser)
                             .WriteElementString("sig", tx.trx(i).sig)
