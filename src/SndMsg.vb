@@ -3,6 +3,7 @@ Public Class SndMsg
 #Region "THIS SECTION IS USED TO DROP SHADOW BEHIND THE FORM"
     Const CS_DROPSHADOW = &H20000
     Dim blnMoving As Boolean = False
+    Dim blnMoved As Boolean = False
     Dim MouseDownX As Integer
     Dim MouseDownY As Integer
     Protected Overrides ReadOnly Property CreateParams() As CreateParams
@@ -77,7 +78,7 @@ Public Class SndMsg
         labCharacterCount.Text = "Message Length:- " + txtMessage.Text.Length.ToString
     End Sub
     Private Sub moveImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles moveImage.Click
-        Me.Close()
+        If Not blnMoved Then Me.Close()
     End Sub
     Private Sub LblHeader_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
          Handles lblHeader.MouseUp, moveImage.MouseUp
@@ -86,6 +87,7 @@ Public Class SndMsg
 
     Private Sub LblHeader_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
         Handles lblHeader.MouseDown, moveImage.MouseDown
+        blnMoved = False
         If e.Button = Windows.Forms.MouseButtons.Left Then
             blnMoving = True
             MouseDownX = e.X
@@ -104,6 +106,7 @@ Public Class SndMsg
                 newLocation.X = Me.Location.X + (e.X - MouseDownX)
                 newLocation.Y = Me.Location.Y + (e.Y - MouseDownY)
                 Me.Location = newLocation
+                If e.X <> MouseDownX OrElse e.Y <> MouseDownY Then blnMoved = True
             End If
 
         End If

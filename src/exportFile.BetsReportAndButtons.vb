@@ -307,6 +307,7 @@ Partial Public Class exportFile
     End Sub
 
     Private Sub LblHeader_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles moveImage.MouseDown, lblHeader.MouseDown
+        blnMoved = False
         If e.Button = Windows.Forms.MouseButtons.Left Then
             blnMoving = True
             ' The press point is stored relative to the control, which moves along with the form.
@@ -325,14 +326,15 @@ Partial Public Class exportFile
                 pTmp.X = Me.Location.X + (e.X - MouseDownX)
                 pTmp.Y = Me.Location.Y + (e.Y - MouseDownY)
                 Me.Location = pTmp
+                If e.X <> MouseDownX OrElse e.Y <> MouseDownY Then blnMoved = True
             End If
         End If
     End Sub
 
     Private Sub moveImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles moveImage.Click
         ' The move image is both a drag handle and the close button, so a click on it closes the
-        ' window.
-        Me.Close()
+        ' window unless the press dragged it.
+        If Not blnMoved Then Me.Close()
     End Sub
 
     Private Sub btnFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolder.Click

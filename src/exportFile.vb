@@ -37,6 +37,7 @@ Partial Class exportFile
     ''' Starts False so no move is in progress when the form opens.
     ''' </summary>
     Private blnMoving As Boolean = False
+    Private blnMoved As Boolean = False
     Private MouseDownX As Integer
     Private MouseDownY As Integer
 

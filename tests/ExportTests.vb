@@ -43,6 +43,7 @@ Public Class ExportTests
 
     <Theory>
     <InlineData("btnTransactions", "txt", "2026-12-01", "2026-12-02", "T0001,T0004", "T0005")>
+    <InlineData("btnTransactions", "xml", "2026-12-01", "2026-12-02", "<rac>1</rac>,T0004", "T0005")>
     <InlineData("btnVenueList", "xml", Nothing, Nothing, "MARINA,IKEJA,WUSE,OSU,TEMA,ADUM", "")>
     <InlineData("btnCashReport", "xlsx", "2026-12-01", "2026-12-02", "T0001,T0004", "T0005")>
     <InlineData("btnDayReport", "txt", "2026-12-01", "2026-12-02", "KEMPTON,ROMFORD,Win,Exacta,Place", "Trifecta")>
@@ -91,6 +92,21 @@ Public Class ExportTests
         Export(f.btnPoolsReport, "txt")
         Assert.Equal("ERROR", f.labPoolsReportStatus.Text)
         Assert.Equal(Cursors.Default, f.Cursor)
+    End Sub
+
+    <Fact>
+    Public Sub DraggingByTheCloseImageMovesTheWindowAndOnlyAPlainClickClosesIt()
+        Dim x = f.Location.X
+        Mouse("OnMouseDown", 5) : Mouse("OnMouseMove", 25) : UI.ClickItem(f.moveImage, "")
+        Assert.Equal(x + 20, f.Location.X)
+        Assert.True(f.Visible)
+        Mouse("OnMouseDown", 5) : UI.ClickItem(f.moveImage, "")
+        Assert.False(f.Visible)
+    End Sub
+
+    Private Sub Mouse(ByVal name As String, ByVal x As Integer)
+        Dim m = GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        m.Invoke(f.moveImage, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x, 5, 0)})
     End Sub
 
     <Fact>
